@@ -73,7 +73,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2.Click
+    Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2.Click, ConnectToolStripMenuItem.Click
         If ToolStripTextBox1.Text = "" Then
             MsgBox("No Computer has been selected!", MsgBoxStyle.Exclamation, "No Computer")
         Else
@@ -101,7 +101,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripButton3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton3.Click
+    Private Sub ToolStripButton3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton3.Click, DisconnectToolStripMenuItem.Click
         ' Only the selected tab's session is disconnected.
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Disconnect()
         ToolStripButton3.Visible = False
