@@ -65,7 +65,8 @@ Public Class Form1
             MsgBox("You can not close your only tab!", MsgBoxStyle.Exclamation, "ERROR")
         Else
             ' i and t must both drop by one below to keep their rules.
-            TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+            ' Disposing the page removes it and disposes its client, which ends the tab's session.
+            TabControl1.SelectedTab.Dispose()
             ' The last tab is selected after a close, whichever tab was removed.
             TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
             i = i - 1
@@ -114,9 +115,9 @@ Public Class Form1
     Private Sub connectcheck_Tick(sender As System.Object, e As System.EventArgs) Handles connectcheck.Tick
 
         ' Only the selected tab is polled, so switching tabs brings the Connect and Disconnect
-        ' buttons to that session's state on the next tick. Values other than -1 and 0 leave the
+        ' buttons to that session's state on the next tick. Values other than 1 and 0 leave the
         ' buttons as they are.
-        If DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connected = -1 Then
+        If DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connected = 1 Then
             ToolStripButton2.Visible = False
             ToolStripButton3.Visible = True
         ElseIf DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connected = 0 Then
@@ -127,56 +128,55 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        ' The slot stores the tab title, not the bare computer name. A tab connected with computer
-        ' "srv01" and user "admin" is titled "srv01admin", and a quick connection later uses that
-        ' whole text as its Server.
-        My.Settings.QC1 = TabControl1.SelectedTab.Text
+        ' The slot stores the tab's Server, not its title: a tab connected with computer "srv01"
+        ' and user "admin" is titled "srv01admin", and a quick connection uses the slot as Server.
+        My.Settings.QC1 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         ' The menu text is read back from the setting, so the quick entry matches what was stored.
         quick1.Text = My.Settings.QC1
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
-        My.Settings.QC2 = TabControl1.SelectedTab.Text
+        My.Settings.QC2 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick2.Text = My.Settings.QC2
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem5.Click
-        My.Settings.QC3 = TabControl1.SelectedTab.Text
+        My.Settings.QC3 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick3.Text = My.Settings.QC3
     End Sub
 
     Private Sub ToolStripMenuItem6_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem6.Click
-        My.Settings.QC4 = TabControl1.SelectedTab.Text
+        My.Settings.QC4 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick4.Text = My.Settings.QC4
     End Sub
 
     Private Sub ToolStripMenuItem7_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem7.Click
-        My.Settings.QC5 = TabControl1.SelectedTab.Text
+        My.Settings.QC5 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick5.Text = My.Settings.QC5
     End Sub
 
     Private Sub ToolStripMenuItem8_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem8.Click
-        My.Settings.QC6 = TabControl1.SelectedTab.Text
+        My.Settings.QC6 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick6.Text = My.Settings.QC6
     End Sub
 
     Private Sub ToolStripMenuItem9_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem9.Click
-        My.Settings.QC7 = TabControl1.SelectedTab.Text
+        My.Settings.QC7 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick7.Text = My.Settings.QC7
     End Sub
 
     Private Sub ToolStripMenuItem10_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem10.Click
-        My.Settings.QC8 = TabControl1.SelectedTab.Text
+        My.Settings.QC8 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick8.Text = My.Settings.QC8
     End Sub
 
     Private Sub ToolStripMenuItem11_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem11.Click
-        My.Settings.QC9 = TabControl1.SelectedTab.Text
+        My.Settings.QC9 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick9.Text = My.Settings.QC9
     End Sub
 
     Private Sub ToolStripMenuItem12_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem12.Click
-        My.Settings.QC10 = TabControl1.SelectedTab.Text
+        My.Settings.QC10 = DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server
         quick10.Text = My.Settings.QC10
     End Sub
 
@@ -353,9 +353,11 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' End stops the program at once, and FormClosing and FormClosed are not raised.
+    ''' End stops the program at once, and FormClosing and FormClosed are not raised, nor is the
+    ''' shutdown that saves the settings, so they are saved first.
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        My.Settings.Save()
         End
     End Sub
 

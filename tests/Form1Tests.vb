@@ -80,7 +80,9 @@ Public Class Form1Tests
         form.NewTabToolStripMenuItem.PerformClick()
         form.NewTabToolStripMenuItem.PerformClick()
         form.TabControl1.SelectedIndex = 0
+        Dim closed = Client(0)
         form.CloseTabToolStripMenuItem.PerformClick()
+        Assert.True(closed.IsDisposed)
         Assert.Equal({"2", "3"}, Titles())
         Assert.Equal(1, form.TabControl1.SelectedIndex)
         ' The next new tab is titled after the count again.
@@ -101,7 +103,7 @@ Public Class Form1Tests
         form.ToolStripButton2.PerformClick()
         Dim rdp = Client(1)
         Assert.Equal({"srv01", "corp", "admin"}, {rdp.Server, rdp.Domain, rdp.UserName})
-        Assert.Equal(-1S, rdp.Connected)
+        Assert.Equal(1S, rdp.Connected)
         Assert.Equal(0S, Client(0).Connected)
         Assert.Equal({"1", "srv01admin"}, Titles())
         Assert.Equal({"", "", ""}, {form.ToolStripTextBox1.Text, form.ToolStripTextBox2.Text, form.ToolStripTextBox3.Text})
@@ -126,7 +128,7 @@ Public Class Form1Tests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
             Invoke(boxes(box - 1).TextBox, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal({"srv02", "corp", "ops"}, {Client(0).Server, Client(0).Domain, Client(0).UserName})
-        Assert.Equal(-1S, Client(0).Connected)
+        Assert.Equal(1S, Client(0).Connected)
         Assert.Equal({"srv02ops"}, Titles())
         Assert.Equal("", form.ToolStripTextBox1.Text)
         AssertConnectShown(False)
@@ -145,7 +147,7 @@ Public Class Form1Tests
     Public Sub ControlMenuConnectsAndDisconnects()
         Type("srv03", "corp", "admin")
         form.ConnectToolStripMenuItem.PerformClick()
-        Assert.Equal(-1S, Client(0).Connected)
+        Assert.Equal(1S, Client(0).Connected)
         Assert.Equal({"srv03admin"}, Titles())
         AssertConnectShown(False)
         form.DisconnectToolStripMenuItem.PerformClick()

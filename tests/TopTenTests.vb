@@ -24,13 +24,13 @@ Public Class TopTenTests
     End Sub
 
     <Fact>
-    Public Sub SetAsStoresTheTabTitleInItsSlot()
+    Public Sub SetAsStoresTheTabServerInItsSlot()
         ConnectFirstTab("srv01", "admin")
         form.ToolStripMenuItem3.PerformClick()
         form.NewTabToolStripMenuItem.PerformClick()
         form.ToolStripMenuItem12.PerformClick()
-        Assert.Equal({"srv01admin", "2"}, {settings.QC1, settings.QC10})
-        Assert.Equal({"srv01admin", "2"}, {form.quick1.Text, form.quick10.Text})
+        Assert.Equal({"srv01", ""}, {settings.QC1, settings.QC10})
+        Assert.Equal({"srv01", ""}, {form.quick1.Text, form.quick10.Text})
         Assert.Equal("", settings.QC2)
     End Sub
 
@@ -52,7 +52,7 @@ Public Class TopTenTests
         Dim rdp = DirectCast(form.TabControl1.SelectedTab.Controls(0), AxMSTSCLib.AxMsRdpClient7)
         Assert.Equal(1, form.TabControl1.SelectedIndex)
         Assert.Equal({"srv04", "srv04"}, {rdp.Server, form.TabControl1.SelectedTab.Text})
-        Assert.Equal(-1S, rdp.Connected)
+        Assert.Equal(1S, rdp.Connected)
     End Sub
 
     <Fact>
@@ -64,7 +64,7 @@ Public Class TopTenTests
         settings.Reload()
         Using nextStart As New Form1
             nextStart.Show()
-            Assert.Equal("srv05ops", nextStart.quick4.Text)
+            Assert.Equal("srv05", nextStart.quick4.Text)
         End Using
     End Sub
 End Class

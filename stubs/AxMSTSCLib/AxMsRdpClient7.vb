@@ -8,12 +8,12 @@ Public Class AxMsRdpClient7
 
     Private state As Short = 0
 
-    Public Property Server As String
+    Public Property Server As String = ""
     Public Property Domain As String
     Public Property UserName As String
 
     ''' <summary>
-    ''' -1 while the session is connected, 0 when it is not.
+    ''' 1 while the session is connected, 0 when it is not.
     ''' </summary>
     Public ReadOnly Property Connected As Short
         Get
@@ -22,7 +22,7 @@ Public Class AxMsRdpClient7
     End Property
 
     Public Sub Connect()
-        state = -1
+        state = 1
     End Sub
 
     Public Sub Disconnect()
