@@ -8,25 +8,25 @@ Public Class Form1
     ''' <summary>
     ''' One more than the number of open tabs, and the title of the next new tab.
     ''' </summary>
-    Dim i As Integer = 1
+    Dim nextTabNumber As Integer = 1
     Dim r As Integer = 1
     ''' <summary>
     ''' Index of the last tab page.
     ''' </summary>
-    Dim t As Integer = 0
+    Dim lastTabIndex As Integer = 0
    
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Dim mstsc As New AxMsRdpClient7
         ' The designer adds no tab page, so Load builds the first one. Its key is "1" and its
-        ' title is the computer box text followed by 1. After this, i is 2.
-        TabControl1.TabPages.Add(1, ToolStripTextBox1.Text & i)
+        ' title is the computer box text followed by 1. After this, nextTabNumber is 2.
+        TabControl1.TabPages.Add(1, ToolStripTextBox1.Text & nextTabNumber)
         ' The page must be selected first because the control is added through SelectedTab.
         TabControl1.SelectTab(0)
         mstsc.Name = r
         mstsc.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(mstsc)
-        i = i + 1
+        nextTabNumber = nextTabNumber + 1
         ' The ten quick-connection entries show the saved slots QC1 to QC10.
         quick1.Text = My.Settings.QC1
         quick2.Text = My.Settings.QC2
@@ -42,35 +42,35 @@ Public Class Form1
 
     End Sub
     Private Sub NewTabToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NewTabToolStripMenuItem.Click
-        ' The page title and the control's Name both take the current i, e.g. "3" when two tabs
-        ' are open.
-        Dim tp As New TabPage(i)
+        ' The page title and the control's Name both take the current nextTabNumber, e.g. "3" when
+        ' two tabs are open.
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        ' t is the index of the last tab page. It starts at 0 for the first tab, rises on each add
-        ' and falls on each close, so this selects the page just added.
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        ' lastTabIndex is the index of the last tab page. It starts at 0 for the first tab, rises on
+        ' each add and falls on each close, so this selects the page just added.
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
     End Sub
 
     Private Sub CloseTabToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
-        ' i stays one above the tab count, because every handler that adds a tab raises it and
-        ' closing lowers it. So i is 2 exactly when one tab is left. The string "2" is converted
-        ' to a number for the comparison.
-        If i = "2" Then
+        ' nextTabNumber stays one above the tab count, because every handler that adds a tab raises
+        ' it and closing lowers it. So nextTabNumber is 2 exactly when one tab is left. The string "2"
+        ' is converted to a number for the comparison.
+        If nextTabNumber = "2" Then
             MsgBox("You can not close your only tab!", MsgBoxStyle.Exclamation, "ERROR")
         Else
-            ' i and t must both drop by one below to keep their rules.
+            ' nextTabNumber and lastTabIndex must both drop by one below to keep their rules.
             ' Disposing the page removes it and disposes its client, which ends the tab's session.
             TabControl1.SelectedTab.Dispose()
             ' The last tab is selected after a close, whichever tab was removed.
             TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
-            i = i - 1
-            t = t - 1
+            nextTabNumber = nextTabNumber - 1
+            lastTabIndex = lastTabIndex - 1
         End If
     End Sub
 
@@ -185,15 +185,15 @@ Public Class Form1
     ''' repeat this with their own slot.
     ''' </summary>
     Private Sub quick1_Click(sender As System.Object, e As System.EventArgs) Handles quick1.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         ' The menu text is used as the server name as it stands, and domain and user name are not
         ' set here. An empty slot still opens a tab and calls Connect.
@@ -204,15 +204,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick2_Click(sender As System.Object, e As System.EventArgs) Handles quick2.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick2.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
@@ -220,15 +220,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick3_Click(sender As System.Object, e As System.EventArgs) Handles quick3.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick3.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
@@ -237,15 +237,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick4_Click(sender As System.Object, e As System.EventArgs) Handles quick4.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick4.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
@@ -253,15 +253,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick5_Click(sender As System.Object, e As System.EventArgs) Handles quick5.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick5.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
@@ -269,15 +269,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick6_Click(sender As System.Object, e As System.EventArgs) Handles quick6.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick6.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
@@ -285,15 +285,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick7_Click(sender As System.Object, e As System.EventArgs) Handles quick7.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick7.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
@@ -301,15 +301,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick8_Click(sender As System.Object, e As System.EventArgs) Handles quick8.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick8.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
@@ -317,15 +317,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick9_Click(sender As System.Object, e As System.EventArgs) Handles quick9.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick9.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
@@ -333,15 +333,15 @@ Public Class Form1
     End Sub
 
     Private Sub quick10_Click(sender As System.Object, e As System.EventArgs) Handles quick10.Click
-        Dim tp As New TabPage(i)
+        Dim tp As New TabPage(nextTabNumber)
         Dim mstsc As New AxMsRdpClient7
-        mstsc.Name = i
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         tp.Controls.Add(mstsc)
         TabControl1.TabPages.Add(tp)
-        t = t + 1
-        TabControl1.SelectedIndex = t
-        i = i + 1
+        lastTabIndex = lastTabIndex + 1
+        TabControl1.SelectedIndex = lastTabIndex
+        nextTabNumber = nextTabNumber + 1
 
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Server = quick10.Text
         DirectCast(TabControl1.SelectedTab.Controls(0), AxMsRdpClient7).Connect()
