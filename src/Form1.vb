@@ -9,7 +9,6 @@ Public Class Form1
     ''' One more than the number of open tabs, and the title of the next new tab.
     ''' </summary>
     Dim nextTabNumber As Integer = 1
-    Dim r As Integer = 1
     ''' <summary>
     ''' Index of the last tab page.
     ''' </summary>
@@ -23,7 +22,7 @@ Public Class Form1
         TabControl1.TabPages.Add(1, ToolStripTextBox1.Text & nextTabNumber)
         ' The page must be selected first because the control is added through SelectedTab.
         TabControl1.SelectTab(0)
-        mstsc.Name = r
+        mstsc.Name = nextTabNumber
         mstsc.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(mstsc)
         nextTabNumber = nextTabNumber + 1
@@ -59,9 +58,8 @@ Public Class Form1
 
     Private Sub CloseTabToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseTabToolStripMenuItem.Click
         ' nextTabNumber stays one above the tab count, because every handler that adds a tab raises
-        ' it and closing lowers it. So nextTabNumber is 2 exactly when one tab is left. The string "2"
-        ' is converted to a number for the comparison.
-        If nextTabNumber = "2" Then
+        ' it and closing lowers it. So nextTabNumber is 2 exactly when one tab is left.
+        If nextTabNumber = 2 Then
             MsgBox("You can not close your only tab!", MsgBoxStyle.Exclamation, "ERROR")
         Else
             ' nextTabNumber and lastTabIndex must both drop by one below to keep their rules.
